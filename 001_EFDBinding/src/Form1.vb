@@ -1,10 +1,10 @@
 Public Class Form1
-    Dim db As New NORTHWNDEntities
+    Dim db As New NORTHWNDEntities1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        cboCustomers.DataSource = (From p In db.Customers).ToList
         cboCustomers.ValueMember = "CustomerID"
         cboCustomers.DisplayMember = "ContactName"
+        cboCustomers.DataSource = (From p In db.Customers).ToList
 
     End Sub
 
@@ -17,7 +17,7 @@ Public Class Form1
 
             If idc <> String.Empty Then
 
-                Dim oQuery = (From p In db.Orders Where p.CustomerID = idc Select p.OrderID, p.OrderDate, p.Freight, p.ShipCountry)
+                Dim oQuery = (From p In db.Orders Where p.Customers.CustomerID = idc Select p.OrderID, p.OrderDate, p.Freight, p.ShipCountry)
 
                 gdvOrders.DataSource = oQuery.ToList
                 ' Count sends a second query to the database rather than counting the loaded list.
@@ -44,5 +44,9 @@ Public Class Form1
 
     Private Sub ClientesPedidosToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClientesPedidosToolStripMenuItem.Click
         Form3.Show()
+    End Sub
+
+    Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SairToolStripMenuItem.Click
+        Me.Close()
     End Sub
 End Class

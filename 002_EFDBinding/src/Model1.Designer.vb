@@ -2,13 +2,15 @@ Option Strict On
 Option Explicit On
 
 Imports System
-Imports System.Data.Objects
-Imports System.Data.Objects.DataClasses
-Imports System.Data.EntityClient
+Imports System.Data.Entity.Core.Objects
+Imports System.Data.Entity.Core.Objects.DataClasses
+Imports System.Data.Entity.Core.EntityClient
 Imports System.ComponentModel
 Imports System.Xml.Serialization
 Imports System.Runtime.Serialization
 
+<Assembly: EdmSchemaAttribute()>
+<Assembly: EdmRelationshipAttribute("NORTHWNDModel1", "FK_Orders_Customers", "Customers", System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.ZeroOrOne, GetType(Customers), "Orders", System.Data.Entity.Core.Metadata.Edm.RelationshipMultiplicity.Many, GetType(Orders))>
 
 Partial Public Class NORTHWNDEntities1
     Inherits ObjectContext

@@ -27,7 +27,7 @@ Public Class Form1
             End If
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub

@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Stand-in for the program's database server (SQL Server, not to be had here): starts Debian's
 # MariaDB on 127.0.0.1:3306 with its own data folder outside git, then (re)creates NORTHWND from
-# 002_EFDBinding/src/NORTHWND.sql and a handful of sample rows.
+# EFDBinding/NORTHWND.sql and a handful of sample rows.
 set -e
 top=$(cd "$(dirname "$0")/.." && pwd)
 data=${NORTHWND_DATA:-/tmp/efdbinding-mariadb}
@@ -20,7 +20,7 @@ CREATE DATABASE NORTHWND;
 CREATE USER IF NOT EXISTS northwnd@'127.0.0.1' IDENTIFIED BY 'northwnd';
 GRANT ALL ON NORTHWND.* TO northwnd@'127.0.0.1';
 USE NORTHWND;
-SOURCE $top/002_EFDBinding/src/NORTHWND.sql;
+SOURCE $top/EFDBinding/NORTHWND.sql;
 INSERT INTO Customers (CustomerID, CompanyName, ContactName, City, Country) VALUES
   ('ALFKI', 'Alfreds Futterkiste', 'Maria Anders', 'Berlin', 'Germany'),
   ('ANATR', 'Ana Trujillo Emparedados y helados', 'Ana Trujillo', 'México D.F.', 'Mexico'),
